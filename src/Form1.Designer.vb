@@ -181,6 +181,7 @@ Partial Class Form1
         '
         'ActivityDBDataGridView
         '
+        Me.ActivityDBDataGridView.AllowUserToAddRows = False
         Me.ActivityDBDataGridView.AutoGenerateColumns = False
         Me.ActivityDBDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.ActivityDBDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6})
@@ -245,7 +246,7 @@ Partial Class Form1
         '
         'SUBJECTComboBox
         '
-        Me.SUBJECTComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ActivityDBBindingSource, "SUBJECT", True))
+        Me.SUBJECTComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ActivityDBBindingSource, "SUBJECT", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SUBJECTComboBox.Enabled = False
         Me.SUBJECTComboBox.FormattingEnabled = True
         Me.SUBJECTComboBox.Items.AddRange(New Object() {"INTRODUCTION TO COMPUTING", "NATIONAL SERVICE TRAINING PROGRAM 1", "UNDERSTANDING THE SELF", "READING IN PHILIPPINE HISTORY", "TEAM SPORTS"})
@@ -480,7 +481,7 @@ Partial Class Form1
         '
         'DEADLINEMonthCalendar
         '
-        Me.DEADLINEMonthCalendar.DataBindings.Add(New System.Windows.Forms.Binding("SelectionRange", Me.ActivityDBBindingSource, "DEADLINE", True))
+        Me.DEADLINEMonthCalendar.DataBindings.Add(New System.Windows.Forms.Binding("SelectionStart", Me.ActivityDBBindingSource, "DEADLINE", True))
         Me.DEADLINEMonthCalendar.Enabled = False
         Me.DEADLINEMonthCalendar.Location = New System.Drawing.Point(696, 347)
         Me.DEADLINEMonthCalendar.Name = "DEADLINEMonthCalendar"

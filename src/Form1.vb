@@ -39,6 +39,7 @@ Public Class Form1
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btn_Add.Click
         ' The new row becomes current, and the bound controls show it until it is saved.
         ActivityDBBindingSource.AddNew()
+        ActivityDBBindingSource.MoveLast()
         ACTIVITY_CODETextBox.Enabled = True
         ACTIVITY_NAMETextBox.Enabled = True
         SUBJECT_CODEComboBox.Enabled = True
