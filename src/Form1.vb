@@ -60,6 +60,7 @@ Public Class Form1
             Me.Validate()
             Me.ActivityDBBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.UpdatedDBDataSet)
+            Me.ActivityDBBindingSource.ResetBindings(False)
             MessageBox.Show("Save successful.", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Me.Enabled = True
 
@@ -137,6 +138,7 @@ Public Class Form1
         ' Apostrophes are doubled so the code stays inside the quoted literal of the filter
         ' expression. Only exact matches are shown, and an empty box matches only rows whose
         ' SUBJECT_CODE is an empty string.
+        ActivityDBBindingSource.MoveFirst()
         ActivityDBBindingSource.Filter = "SUBJECT_CODE = '" & cmb_Search.Text.Replace("'", "''") & "'"
 
     End Sub

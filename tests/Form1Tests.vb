@@ -39,6 +39,7 @@ Public Class Form1Tests
         Answer("Yes", "OK")
         form.btn_SAVE.PerformClick()
         Assert.Equal({"A2", "GE101", "UNDERSTANDING THE SELF", "Reflection", #12/24/2026#, #12/23/2026#}, GetRows()(1))
+        Assert.Equal(2, form.ActivityDBDataGridView.Rows.Count)
         Assert.True(form.btn_Add.Enabled)
         Assert.False(form.ACTIVITY_CODETextBox.Enabled)
     End Sub
@@ -113,6 +114,8 @@ Public Class Form1Tests
         SetRows(Lab, Essay, {"A3", "", "", "Notes", #12/26/2026#, #12/25/2026#})
         Dim form = StartForm1()
         Dim grid = form.ActivityDBDataGridView
+        form.btn_NEXT.PerformClick()
+        form.btn_NEXT.PerformClick()
         form.cmb_Search.Text = "PE4"
         form.btn_Search.PerformClick()
         Assert.Equal(1, grid.Rows.Count)
