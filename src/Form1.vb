@@ -39,6 +39,7 @@ Public Class Form1
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btn_Add.Click
         ' The new row becomes current, and the bound controls show it until it is saved.
         ActivityDBBindingSource.AddNew()
+        ' Mono's AddNew leaves the position where it was; the new row is the last one.
         ActivityDBBindingSource.MoveLast()
         ACTIVITY_CODETextBox.Enabled = True
         ACTIVITY_NAMETextBox.Enabled = True
@@ -60,6 +61,7 @@ Public Class Form1
             Me.Validate()
             Me.ActivityDBBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.UpdatedDBDataSet)
+            ' Mono's grid shows an added row twice until the bindings are reset.
             Me.ActivityDBBindingSource.ResetBindings(False)
             MessageBox.Show("Save successful.", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Me.Enabled = True
@@ -138,6 +140,7 @@ Public Class Form1
         ' Apostrophes are doubled so the code stays inside the quoted literal of the filter
         ' expression. Only exact matches are shown, and an empty box matches only rows whose
         ' SUBJECT_CODE is an empty string.
+        ' Mono does not filter while the current row lies past the rows that match.
         ActivityDBBindingSource.MoveFirst()
         ActivityDBBindingSource.Filter = "SUBJECT_CODE = '" & cmb_Search.Text.Replace("'", "''") & "'"
 

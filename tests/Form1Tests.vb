@@ -114,6 +114,7 @@ Public Class Form1Tests
         SetRows(Lab, Essay, {"A3", "", "", "Notes", #12/26/2026#, #12/25/2026#})
         Dim form = StartForm1()
         Dim grid = form.ActivityDBDataGridView
+        ' From the last row, past the one that matches.
         form.btn_NEXT.PerformClick()
         form.btn_NEXT.PerformClick()
         form.cmb_Search.Text = "PE4"
