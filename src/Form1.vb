@@ -84,9 +84,9 @@ Public Class Form1
     Private Sub btn_REMOVE_Click(sender As Object, e As EventArgs) Handles btn_REMOVE.Click
         Dim result As DialogResult
         result = MessageBox.Show("Do you want to delete your selection?", "Warning", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-        If (result = DialogResult.Yes) Then
-            ' This marks the current row as deleted, and UpdateAll then sends the delete. A
-            ' current row must exist.
+        ' With no current row (an empty list, or a search that shows none) nothing is deleted.
+        If (result = DialogResult.Yes) AndAlso ActivityDBBindingSource.Current IsNot Nothing Then
+            ' This marks the current row as deleted, and UpdateAll then sends the delete.
             ActivityDBBindingSource.RemoveCurrent()
             Me.Validate()
             Me.ActivityDBBindingSource.EndEdit()
@@ -120,7 +120,7 @@ Public Class Form1
     End Sub
 
     Private Sub btn_PE_Click(sender As Object, e As EventArgs) Handles btn_PE.Click
-        System.Diagnostics.Process.Start("https://meet.google.com/MEETING-CODE-1")
+        System.Diagnostics.Process.Start("https://meet.google.com/MEETING-CODE-5")
     End Sub
 
     Private Sub btn_GE1_Click(sender As Object, e As EventArgs) Handles btn_GE1.Click

@@ -81,6 +81,12 @@ Public Class Form1Tests
         form.btn_REMOVE.PerformClick()
         Assert.Equal({Essay}, GetRows())
         Assert.Equal(1, form.ActivityDBDataGridView.Rows.Count)
+        ' A search that shows no row leaves nothing to delete.
+        form.cmb_Search.Text = "GE102"
+        form.btn_Search.PerformClick()
+        Answer("Yes")
+        form.btn_REMOVE.PerformClick()
+        Assert.Equal({Essay}, GetRows())
     End Sub
 
     <Fact>
