@@ -36,7 +36,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btn_Add.Click
+    Private Sub btn_Add_Click(sender As Object, e As EventArgs) Handles btn_Add.Click
         ' The new row becomes current, and the bound controls show it until it is saved.
         ActivityDBBindingSource.AddNew()
         ' Mono's AddNew leaves the position where it was; the new row is the last one.
@@ -53,7 +53,7 @@ Public Class Form1
         btn_UPDATE.Enabled = False
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btn_SAVE.Click
+    Private Sub btn_SAVE_Click(sender As Object, e As EventArgs) Handles btn_SAVE.Click
         Dim result As DialogResult
         result = MessageBox.Show("Do you want to continue to save changes?", "Question", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
         If (result = DialogResult.Yes) Then
