@@ -25,7 +25,7 @@ Partial Class Form2
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form2))
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
-        Me.btn_Show = New System.Windows.Forms.Button()
+        Me.btn_Close = New System.Windows.Forms.Button()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
         Me.BunifuDragControl1 = New Bunifu.Framework.UI.BunifuDragControl(Me.components)
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -42,16 +42,16 @@ Partial Class Form2
         Me.PictureBox1.TabIndex = 0
         Me.PictureBox1.TabStop = False
         '
-        'btn_Show
+        'btn_Close
         '
-        Me.btn_Show.Font = New System.Drawing.Font("Proxima Nova Rg", 8.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btn_Show.ForeColor = System.Drawing.Color.Black
-        Me.btn_Show.Location = New System.Drawing.Point(644, 5)
-        Me.btn_Show.Name = "btn_Show"
-        Me.btn_Show.Size = New System.Drawing.Size(141, 28)
-        Me.btn_Show.TabIndex = 28
-        Me.btn_Show.Text = "CLOSE SCHEDULE"
-        Me.btn_Show.UseVisualStyleBackColor = True
+        Me.btn_Close.Font = New System.Drawing.Font("Proxima Nova Rg", 8.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn_Close.ForeColor = System.Drawing.Color.Black
+        Me.btn_Close.Location = New System.Drawing.Point(644, 5)
+        Me.btn_Close.Name = "btn_Close"
+        Me.btn_Close.Size = New System.Drawing.Size(141, 28)
+        Me.btn_Close.TabIndex = 28
+        Me.btn_Close.Text = "CLOSE SCHEDULE"
+        Me.btn_Close.UseVisualStyleBackColor = True
         '
         'PictureBox2
         '
@@ -77,7 +77,7 @@ Partial Class Form2
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(25, Byte), Integer), CType(CType(116, Byte), Integer), CType(CType(210, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(790, 476)
         Me.Controls.Add(Me.PictureBox2)
-        Me.Controls.Add(Me.btn_Show)
+        Me.Controls.Add(Me.btn_Close)
         Me.Controls.Add(Me.PictureBox1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -91,7 +91,7 @@ Partial Class Form2
     End Sub
 
     Friend WithEvents PictureBox1 As PictureBox
-    Friend WithEvents btn_Show As Button
+    Friend WithEvents btn_Close As Button
     Friend WithEvents PictureBox2 As PictureBox
     Friend WithEvents BunifuDragControl1 As Bunifu.Framework.UI.BunifuDragControl
 End Class

@@ -7,7 +7,7 @@ Public Class ScheduleTests
         Dim schedule = My.Forms.Form2
         Assert.True(schedule.Visible)
         Assert.False(form.Enabled)
-        schedule.btn_Show.PerformClick()
+        schedule.btn_Close.PerformClick()
         Application.DoEvents()
         Assert.True(schedule.IsDisposed)
         Assert.True(form.Enabled)
