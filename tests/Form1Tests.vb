@@ -1,4 +1,4 @@
-' The jobs of Form1, each through its own handlers, on rows that the test puts in the database.
+' What Form1 does, each through its own handlers, on rows that the test puts in the database.
 Public Class Form1Tests
     Private Shared ReadOnly Lab As Object() = {"A1", "IT101", "INTRODUCTION TO COMPUTING", "Lab 1", #12/20/2026#, #12/18/2026#}
     Private Shared ReadOnly Essay As Object() = {"A2", "PE4", "TEAM SPORTS", "Essay", #12/22/2026#, #12/21/2026#}
